@@ -80,23 +80,15 @@ Public Class VerUPTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Command1CopiesEveryEntryIntoThePresetFolderAndEnds()
+    ''' <summary>Check1's preset C:\BELNOTOR\ (the folder C: beside the program here), and Check3's typed folder.</summary>
+    <Theory>
+    <InlineData("Check1", "C:/BELNOTOR")>
+    <InlineData("Check3", "DK")>
+    Public Sub Command1CopiesEveryEntryIntoTheChosenFolderAndEnds(ByVal box As String, ByVal folder As String)
         Dim place = NewPlace()
-        Dim target = Path.Combine(place, "C:", "BELNOTOR")
+        Dim target = Path.Combine(place, folder)
         Directory.CreateDirectory(Path.Combine(target, "GDATA"))
-        Dim run = Drive(place, "Check1")
-        Assert.Equal(0, run.ExitCode)
-        Assert.Contains("MsgBox: バージョンアップが完了いたしました | Label2: 成功しました。", run.Output)
-        AssertCopied(place, target, 0, 213)
-    End Sub
-
-    <Fact>
-    Public Sub Command1CopiesEveryEntryIntoTheTypedFolderAndEnds()
-        Dim place = NewPlace()
-        Dim target = Path.Combine(place, "DK")
-        Directory.CreateDirectory(Path.Combine(target, "GDATA"))
-        Dim run = Drive(place, "Check3", target)
+        Dim run = Drive(place, box, target)
         Assert.Equal(0, run.ExitCode)
         Assert.Contains("MsgBox: バージョンアップが完了いたしました | Label2: 成功しました。", run.Output)
         AssertCopied(place, target, 0, 213)
