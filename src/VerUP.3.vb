@@ -261,10 +261,11 @@ Partial Friend Class VerUP
     End Sub
 
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
-        ' The dialog result is not checked, so Text1 receives whatever FileName holds after the
-        ' dialog closes, including when the dialog is cancelled.
-        CommonDialog1Open.ShowDialog()
-        Text1.Text = CommonDialog1Open.FileName
+        ' Text1 receives FileName only when a file is chosen; a cancelled dialog leaves Text1 as
+        ' it is.
+        If CommonDialog1Open.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Text1.Text = CommonDialog1Open.FileName
+        End If
     End Sub
 
     Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged

@@ -61,22 +61,34 @@ Public Class VerUPTests
         End Using
     End Sub
 
+    ''' <summary>Then, as Label4 asks, the file name is deleted from Text1; 参照 again, cancelled, leaves Text1 as it is.</summary>
     <Fact>
-    Public Sub Command3PutsTheFileChosenInTheDialogIntoText1()
+    Public Sub Command3PutsTheFileChosenInTheDialogIntoText1_ACancelledDialogLeavesText1()
         Dim chosen = Path.Combine(NewFolder(), "BELNOTOR.EXE")
         File.WriteAllText(chosen, "")
         Using form = ShownForm()
             form.Check3.CheckState = CheckState.Checked
+            Dim cancel = False
             Dim person As New Timer With {.Interval = 100}
             AddHandler person.Tick,
                 Sub()
                     person.Stop()
-                    DialogPart(Of ComboBox)(form.CommonDialog1Open, "fileNameComboBox").Text = chosen
-                    DialogPart(Of Button)(form.CommonDialog1Open, "openSaveButton").PerformClick()
+                    If cancel Then
+                        DialogPart(Of Button)(form.CommonDialog1Open, "cancelButton").PerformClick()
+                    Else
+                        DialogPart(Of ComboBox)(form.CommonDialog1Open, "fileNameComboBox").Text = chosen
+                        DialogPart(Of Button)(form.CommonDialog1Open, "openSaveButton").PerformClick()
+                    End If
                 End Sub
             person.Start()
             form.Command3.PerformClick()
             Assert.Equal(chosen, form.Text1.Text)
+
+            form.Text1.Text = Path.GetDirectoryName(chosen)
+            cancel = True
+            person.Start()
+            form.Command3.PerformClick()
+            Assert.Equal(Path.GetDirectoryName(chosen), form.Text1.Text)
         End Using
     End Sub
 
