@@ -1,10 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
 Imports System.IO
-Imports System.Convert
-Imports System.Object
 
 Partial Friend Class VerUP
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports AxKsOCX.AxVoice
 Partial Friend Class VerUP
     Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "
