@@ -17,7 +17,7 @@ Partial Friend Class VerUP
         Else
             ' Tells the user that the source file or the destination folder is missing. Nothing
             ' has been copied when this path is taken.
-            ret = CStr(MsgBox("コピー元ファイルが無いか、コピー先フォルダーがありません。"))
+            MsgBox("コピー元ファイルが無いか、コピー先フォルダーがありません。")
             Exit Sub
         End If
         ' Paths are built by plain concatenation, so T1 and T2 must each end with a path
@@ -245,8 +245,7 @@ Partial Friend Class VerUP
         Label2.Text = "成功しました。"
         ' The message box blocks until it is dismissed. The End that follows then stops the
         ' application at once.
-        ret = CStr(MsgBox("バージョンアップが完了いたしました"))
-        End
+        MsgBox("バージョンアップが完了いたしました")
         End
     End Sub
 

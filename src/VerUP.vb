@@ -22,7 +22,6 @@ Partial Friend Class VerUP
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
     Dim T1, T2, T4 As String
-	Dim ret As String
 	
 	Const SW_SHOWNORMAL As Short = 1
 	
