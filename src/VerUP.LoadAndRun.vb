@@ -91,18 +91,18 @@ Partial Friend Class VerUP
         ' in D:\Upd gives D:\Upd\files\.
         T2 = My.Application.Info.DirectoryPath & "\files\"
         ' The checks run in this order and a later checked box overwrites T1, so Check3 (the typed
-        ' folder) wins over Check4, Check2 and Check1. Only CheckState 1 (Checked) counts. With no
+        ' folder) wins over Check4, Check2 and Check1. Only Checked counts. With no
         ' box checked, T1 stays empty and up900 still runs.
-        If Check1.CheckState = 1 Then
+        If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
             T1 = "C:\BELNOTOR\"
         End If
-        If Check2.CheckState = 1 Then
+        If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
             T1 = "C:\Program Files\BELNOTOR\"
         End If
-        If Check4.CheckState = 1 Then
+        If Check4.CheckState = System.Windows.Forms.CheckState.Checked Then
             T1 = "C:\Program Files (x86)\BELNOTOR\"
         End If
-        If Check3.CheckState = 1 Then
+        If Check3.CheckState = System.Windows.Forms.CheckState.Checked Then
             ' Appending a backslash keeps T1 ending in one, like the preset paths.
             T1 = Text1.Text & "\"
         End If
