@@ -83,32 +83,31 @@ Partial Friend Class VerUP
         ' This is set again on each click because the current directory can change after load.
         ChDir(My.Application.Info.DirectoryPath)
 
-        ' Clearing these first keeps values from an earlier click from reaching up900.
-        T1 = ""
-        T2 = ""
-        T4 = ""
+        ' Clearing these first keeps values from an earlier click from reaching CopyUpdateFiles.
+        TargetFolder = ""
+        SourceFolder = ""
         ' The update files come from the files folder beside the updater. For example, an updater
         ' in D:\Upd gives D:\Upd\files\.
-        T2 = My.Application.Info.DirectoryPath & "\files\"
-        ' The checks run in this order and a later checked box overwrites T1, so Check3 (the typed
-        ' folder) wins over Check4, Check2 and Check1. Only Checked counts. With no
-        ' box checked, T1 stays empty and up900 still runs.
+        SourceFolder = My.Application.Info.DirectoryPath & "\files\"
+        ' The checks run in this order and a later checked box overwrites TargetFolder, so Check3
+        ' (the typed folder) wins over Check4, Check2 and Check1. Only Checked counts. With no box
+        ' checked, TargetFolder stays empty and CopyUpdateFiles still runs.
         If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
-            T1 = "C:\BELNOTOR\"
+            TargetFolder = "C:\BELNOTOR\"
         End If
         If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
-            T1 = "C:\Program Files\BELNOTOR\"
+            TargetFolder = "C:\Program Files\BELNOTOR\"
         End If
         If Check4.CheckState = System.Windows.Forms.CheckState.Checked Then
-            T1 = "C:\Program Files (x86)\BELNOTOR\"
+            TargetFolder = "C:\Program Files (x86)\BELNOTOR\"
         End If
         If Check3.CheckState = System.Windows.Forms.CheckState.Checked Then
-            ' Appending a backslash keeps T1 ending in one, like the preset paths.
-            T1 = Text1.Text & "\"
+            ' Appending a backslash keeps TargetFolder ending in one, like the preset paths.
+            TargetFolder = Text1.Text & "\"
         End If
 
 
-        Call up900()
+        Call CopyUpdateFiles()
 
     End Sub
 End Class

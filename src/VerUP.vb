@@ -21,7 +21,7 @@ Partial Friend Class VerUP
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
-    Dim T1, T2, T4 As String
+    Dim TargetFolder, SourceFolder As String
 	
 	Const SW_SHOWNORMAL As Short = 1
 	
