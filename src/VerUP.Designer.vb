@@ -7,7 +7,7 @@ Partial Class VerUP
         InitializeComponent()
     End Sub
 
-    'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
+    'Form は Dispose をオーバーライドして、コンポーネントの一覧を破棄します。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
         If Disposing Then

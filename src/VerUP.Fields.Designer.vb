@@ -1,6 +1,6 @@
 Partial Friend Class VerUP
     Inherits System.Windows.Forms.Form
-#Region "Windows 窗體設計工具產生的程式碼 "
+#Region "Windows フォーム デザイナで生成されたコード "
     Friend WithEvents AxVoice1 As AxKsOCX.AxVoice
     Public WithEvents _Text2_70 As System.Windows.Forms.TextBox
     Public WithEvents _Text2_71 As System.Windows.Forms.TextBox

@@ -5,7 +5,7 @@ Option Explicit On
 Partial Friend Class VerUP
 	Inherits System.Windows.Forms.Form
 
-    '為 Windows Form 設計工具的必要項
+    'Windows フォーム デザイナで必要です。
     Private components As System.ComponentModel.IContainer
 
     Public ToolTip1 As System.Windows.Forms.ToolTip
